@@ -37,6 +37,6 @@ Public Class ChoosePlayers
         init.PlayerSequence(1).myTypeOfPlayer = cmb_green.Text
         MainFrm.pctCurrPlayer.Image = My.Forms.graphics.marble_marble.Image
         init.GameStage = "Running"
-        Me.Hide()
+        Me.Close()
     End Sub
 End Class

@@ -463,7 +463,7 @@ Partial Public Class MainFrm
         Dim strHelpFileName As String
         ' The help file is looked up next to the program, whose path is the first command-line
         ' argument.
-        strHelpFileName = System.IO.Path.GetDirectoryName(System.Environment.GetCommandLineArgs()(0)) & "\StickValues.chm"
+        strHelpFileName = System.IO.Path.Combine(System.IO.Path.GetDirectoryName(System.Environment.GetCommandLineArgs()(0)), "StickValues.chm")
         Help.ShowHelp(Me, strHelpFileName)
     End Sub
 #End Region

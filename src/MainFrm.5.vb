@@ -597,7 +597,7 @@ Partial Public Class MainFrm
     ''' </summary>
     Private Sub ToolStripMenuItem2_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem2.Click
         Dim loadcom As String = System.IO.Path.GetDirectoryName(System.Environment.GetCommandLineArgs()(0))
-        Dim strFilepath As String = loadcom & "\Rules.chm"
+        Dim strFilepath As String = System.IO.Path.Combine(loadcom, "Rules.chm")
         ' ShowHelp is given this form as parent so the help window is tied to the main window.
         System.Windows.Forms.Help.ShowHelp(Me, strFilepath)
     End Sub

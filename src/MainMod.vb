@@ -390,9 +390,9 @@ EindeValidatie:
             End If ' end of maytuteraroundforcitadel
         End If  ' direction upwards
 
-        ' Remove moved scores from ListBox.Items
-        For i = Lb.SelectedItems.Count - 1 To 0 Step -1
-            Lb.Items.Remove(Lb.SelectedItems(i))
+        ' Remove moved scores from ListBox.Items, by index, so that equal scores each go once
+        For i = Lb.SelectedIndices.Count - 1 To 0 Step -1
+            Lb.Items.RemoveAt(Lb.SelectedIndices(i))
         Next
         ' en als laatste de item verwijderen
         ' prepare for scenario in which a new piece is poppedfromhome and moved

@@ -22,6 +22,10 @@ Module init
         Dim Route As String         'bv.: 12-14-16
         Dim Finished As Boolean
     End Structure
+    Public Enum Players
+        white = 0
+        green = 1
+    End Enum
     Public Structure ScoreCombinationsRecord
         Dim Score As Int32
         Dim Members As String
@@ -799,7 +803,7 @@ Module init
         'Zoek naar de combinaties van element 2 met een volgend element
         aantal0 = aantalIn - 2
         If aantal0 > 0 Then
-            For j = 3 To aantal0 + 1
+            For j = 3 To aantal0 + 2
                 Somi = Lb.Items(2) + Lb.Items(j)
                 If Array.FindIndex(Combinaties, Function(f As ScoreCombinationsRecord) f.Score = Somi) < 0 Then
                     cnt = cnt + 1
