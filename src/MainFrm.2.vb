@@ -1016,6 +1016,7 @@ Partial Public Class MainFrm
         '
         'green_home01
         '
+        Me.green_home01.BackColor = System.Drawing.Color.Transparent
         Me.green_home01.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.green_home01.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
         Me.green_home01.Location = New System.Drawing.Point(685, 51)
@@ -1026,6 +1027,7 @@ Partial Public Class MainFrm
         '
         'green_home02
         '
+        Me.green_home02.BackColor = System.Drawing.Color.Transparent
         Me.green_home02.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.green_home02.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
         Me.green_home02.Location = New System.Drawing.Point(745, 51)
@@ -1036,6 +1038,7 @@ Partial Public Class MainFrm
         '
         'green_home03
         '
+        Me.green_home03.BackColor = System.Drawing.Color.Transparent
         Me.green_home03.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.green_home03.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
         Me.green_home03.Location = New System.Drawing.Point(805, 51)
@@ -1046,6 +1049,7 @@ Partial Public Class MainFrm
         '
         'green_home04
         '
+        Me.green_home04.BackColor = System.Drawing.Color.Transparent
         Me.green_home04.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.green_home04.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
         Me.green_home04.Location = New System.Drawing.Point(865, 51)
@@ -1056,6 +1060,7 @@ Partial Public Class MainFrm
         '
         'white_home01
         '
+        Me.white_home01.BackColor = System.Drawing.Color.Transparent
         Me.white_home01.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.white_home01.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
         Me.white_home01.Location = New System.Drawing.Point(685, 548)
@@ -1066,6 +1071,7 @@ Partial Public Class MainFrm
         '
         'white_home02
         '
+        Me.white_home02.BackColor = System.Drawing.Color.Transparent
         Me.white_home02.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.white_home02.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
         Me.white_home02.Location = New System.Drawing.Point(745, 548)
@@ -1076,6 +1082,7 @@ Partial Public Class MainFrm
         '
         'white_home03
         '
+        Me.white_home03.BackColor = System.Drawing.Color.Transparent
         Me.white_home03.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.white_home03.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
         Me.white_home03.Location = New System.Drawing.Point(805, 548)
@@ -1086,6 +1093,7 @@ Partial Public Class MainFrm
         '
         'white_home04
         '
+        Me.white_home04.BackColor = System.Drawing.Color.Transparent
         Me.white_home04.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.white_home04.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
         Me.white_home04.Location = New System.Drawing.Point(865, 548)
