@@ -72,7 +72,7 @@ Public Module Ui
 
     ''' <summary>A newly loaded main window, no game running.</summary>
     Public Sub Load()
-        If My.Forms.MainFrm IsNot Nothing Then My.Forms.MainFrm = Nothing
+        My.Forms.MainFrm = Nothing
         ' A new process starts with these; a game before would leave them behind.
         GameStage = "Idle"
         CellOffLimit = Nothing
