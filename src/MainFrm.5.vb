@@ -569,13 +569,17 @@ Partial Public Class MainFrm
     ''' <summary>
     ''' File.Exists also returns False when the path cannot be checked, so an unreadable file gets
     ''' the same "not found" message. Process.Start opens the PDF with the application associated
-    ''' with .pdf. A failure, for example no associated application, is caught and reported instead
-    ''' of ending the program.
+    ''' with .pdf, under Mono on Unix through xdg-open. A failure, for example no associated
+    ''' application, is caught and reported instead of ending the program.
     ''' </summary>
     Private Sub ProfessorFinkelsAgonGameToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ProfessorFinkelsAgonGameToolStripMenuItem.Click
         Try
             If File.Exists(Path.Combine(My.Application.Info.DirectoryPath, "ashtapada.pdf")) Then
-                Process.Start(Path.Combine(My.Application.Info.DirectoryPath, "ashtapada.pdf"))
+                If Environment.OSVersion.Platform = PlatformID.Unix Then
+                    Process.Start("xdg-open", """" & Path.Combine(My.Application.Info.DirectoryPath, "ashtapada.pdf") & """")
+                Else
+                    Process.Start(Path.Combine(My.Application.Info.DirectoryPath, "ashtapada.pdf"))
+                End If
             Else
                 MsgBox("PDF file not found", MsgBoxStyle.Information, "The Jungle game says:")
             End If

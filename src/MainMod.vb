@@ -390,7 +390,10 @@ EindeValidatie:
             End If ' end of maytuteraroundforcitadel
         End If  ' direction upwards
 
-        ' Remove moved scores from ListBox.Items, by index, so that equal scores each go once
+        ' Remove moved scores from ListBox.Items, by index, so that equal scores each go once.
+        ' Scrolled to the top first: Mono's ListBox throws while it repaints a list whose top item
+        ' has been removed.
+        Lb.TopIndex = 0
         For i = Lb.SelectedIndices.Count - 1 To 0 Step -1
             Lb.Items.RemoveAt(Lb.SelectedIndices(i))
         Next
@@ -2202,9 +2205,9 @@ eindelijn:
                     Exit Do
                 End If
 
-                ' A combination totalling exactly DistanceFromHome plus 1 is tried before the
+                ' A combination totalling exactly DistanceFromHome plus 1 is tried once, before the
                 ' others: at distance 4, a combination worth 5.
-                If (distance_from_home > 0) Then
+                If (distance_from_home > 0) AndAlso Not MovePawn Then
                     'Find straight to home 
                     j = Array.FindIndex(Combinaties, Function(f) f.Score = distance_from_home + 1)
                     If j >= 0 Then

@@ -232,7 +232,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub Finkel_OpensWithItsPictureAndText()
+    Public Sub Finkel_OpensWithItsPictureAndTextAndItsLinkOpensTheAddress()
         Run(Sub()
                 Load()
                 Dim picture As Image = Nothing, text As String = Nothing
@@ -240,11 +240,23 @@ Public Class JobTests
                                Dim window = CType(f, Finkel)
                                picture = window.PictureBox1.Image
                                text = window.Label2.Text
+                               Raise(window.LinkLabel, "OnLinkClicked", New LinkLabelLinkClickedEventArgs(window.LinkLabel.Links(0)))
                                window.btn_close.PerformClick()
                            End Sub
-                MainFrm.ToolStripMenuItem3.PerformClick()
+                Dim opened = OpenedBy(Sub() MainFrm.ToolStripMenuItem3.PerformClick())
                 Assert.Equal(New Size(250, 188), picture.Size)
                 Assert.StartsWith("Irving Finkel", text)
+                Assert.Equal("https://en.wikipedia.org/wiki/Irving_Finkel", opened)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub FinkelsGamePdf_IsHandedToXdgOpen()
+        Run(Sub()
+                Load()
+                Dim opened = OpenedBy(Sub() MainFrm.ProfessorFinkelsAgonGameToolStripMenuItem.PerformClick())
+                Assert.Equal(IO.Path.Combine(My.Application.Info.DirectoryPath, "ashtapada.pdf"), opened)
+                Assert.Empty(Said)
             End Sub)
     End Sub
 

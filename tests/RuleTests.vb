@@ -137,4 +137,40 @@ Public Class RuleTests
                 Assert.Equal(1, CurrentPlayer)
             End Sub)
     End Sub
+
+    ''' <summary>Six scores are more than the list shows, so choosing the last scrolls it.</summary>
+    <Fact>
+    Public Sub Move_UsesUpTheScoresOfAListScrolledByItsSelection()
+        Run(Sub()
+                Game()
+                Place(0, "pb_w03_y17")
+                PlayerSequence(0).Stage = "Started"
+                PlayerSequence(1).Stage = "Started"
+                MainFrm.lb_stack1.Items.AddRange({4, 4, 4, 4, 4})
+                ProcessThrow(2)
+                WhiteMoves("pb_w03_y17")
+                Assert.Equal("pb_w25_y11", Pawns(0).MyCurrentLocation)
+                Assert.Equal(0, MainFrm.lb_stack1.Items.Count)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Computer_PassesWhenItsStraightHomeMoveIsNotAllowed()
+        Run(Sub()
+                Game()
+                PlayerSequence(0).myTypeOfPlayer = ComputerOpponent
+                Place(0, "pb_w61_y00")
+                Place(1, "pb_w62_y00")
+                Place(2, "pb_w62_y00")
+                Place(3, "pb_w53_y59")
+                PlayerSequence(0).Stage = "Started"
+                PlayerSequence(1).Stage = "Started"
+                MainFrm.lb_stack1.Items.AddRange({2, 4, 4})
+                CellOffLimit = MainFrm.pb_w53_y59
+                ComputerOpponentMovePiece()
+                Assert.Equal(1, CurrentPlayer)
+                Assert.Equal({2, 4, 4}, MainFrm.lb_stack1.Items.Cast(Of Integer)())
+                Assert.Equal("pb_w53_y59", Pawns(3).MyCurrentLocation)
+            End Sub)
+    End Sub
 End Class

@@ -148,4 +148,26 @@ Public Module Ui
             Click(list)
         Next
     End Sub
+
+    ''' <summary>Runs the steps with a stand-in xdg-open first on PATH and tells what it was given to open.</summary>
+    Public Function OpenedBy(steps As Action) As String
+        Dim folder = IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())
+        Dim opened = IO.Path.Combine(folder, "opened")
+        IO.Directory.CreateDirectory(folder)
+        IO.File.WriteAllText(IO.Path.Combine(folder, "xdg-open"), "#!/bin/sh" & vbLf & "printf %s ""$1"" > """ & opened & ".part"" && mv """ & opened & ".part"" """ & opened & """" & vbLf)
+        Process.Start("chmod", "+x " & IO.Path.Combine(folder, "xdg-open")).WaitForExit()
+        Dim path = Environment.GetEnvironmentVariable("PATH")
+        Environment.SetEnvironmentVariable("PATH", folder & ":" & path)
+        Try
+            steps()
+            Dim waited = Stopwatch.StartNew()
+            Do Until IO.File.Exists(opened) OrElse waited.Elapsed.TotalSeconds > 10
+                Application.DoEvents()
+                Thread.Sleep(50)
+            Loop
+        Finally
+            Environment.SetEnvironmentVariable("PATH", path)
+        End Try
+        Return If(IO.File.Exists(opened), IO.File.ReadAllText(opened), Nothing)
+    End Function
 End Module
