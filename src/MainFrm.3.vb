@@ -167,11 +167,12 @@ Partial Public Class MainFrm
         ' Re-entry guard: a click handled by a DoEvents call inside this handler finds the flag
         ' True and falls through without casting.
         If DiceClickBeingProcessed = False Then ' not yet running.
-            DiceClickBeingProcessed = True ' set the flag to say thet we ARE now processing.
-
             If Waiting4Selection Then Exit Sub ' ignore button events while waiting for use to make a selection (from listbox)
 
             If GameStage = "Idle" Then Exit Sub 'do nothing if no game is loaded
+
+            ' Set only past the two exits above, which would otherwise leave it set.
+            DiceClickBeingProcessed = True ' set the flag to say thet we ARE now processing.
 
             ' The button is greyed and disabled before the animation starts, so it cannot start a
             ' second cast. Nothing in this handler enables it again.

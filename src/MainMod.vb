@@ -180,7 +180,8 @@ Module MainMod
                 ' stack: 2 onto 2 strikes, 1 onto 2 is refused. Own pieces already on the cell are
                 ' not counted on either side.
                 If NumberOfOpponentsOnTheCell > NumberOfTokens2Move Then
-                    MsgBox("The destination contains a stack of " & NumberOfOpponentsOnTheCell.ToString & " " & OpponentsColor & " pieces." _
+                    ' Only a human is told; the computer's trial moves are refused silently.
+                    If PlayerSequence(CurrentPlayer).myTypeOfPlayer = "Human Opponent" Then MsgBox("The destination contains a stack of " & NumberOfOpponentsOnTheCell.ToString & " " & OpponentsColor & " pieces." _
                            & vbCrLf & "You are not moving enough pieces to beat that number of the opposition.", vbQuestion + vbYesNoCancel + vbCritical,
                             "Invalid Destination:")
                     reply = False
@@ -233,15 +234,16 @@ EindeValidatie:
             Case Else
         End Select
 
-        ' ValidateMove reads VinkLocation and may already strike the destination, so it runs
-        ' first. A refused move returns here with the scores still selected.
-        If Not ValidateMove(Moveable, Destination) Then
-            Log("Please change your selection")
+        ' ValidateMove reads VinkLocation as a board cell, so an untick (the park) stops here first.
+        If VinkLocation Is Nothing OrElse VinkLocation Is MainFrm.park Then
+            MsgBox("No Token selected yet")
             Exit Sub
         End If
 
-        If VinkLocation Is Nothing Then
-            MsgBox("No Token selected yet")
+        ' ValidateMove may already strike the destination. A refused move returns here with the
+        ' scores still selected.
+        If Not ValidateMove(Moveable, Destination) Then
+            Log("Please change your selection")
             Exit Sub
         End If
 
@@ -2014,7 +2016,7 @@ eindelijn:
         AantalTokensDieNogOpgezetKunnenWorden = Math.Min(num2Enter, _
                                                          number_of_1s_in_lb)
 
-        ' Only 0 and 1 have a case; a count of 2 or more takes no action here.
+        ' One piece enters at a time; with more 1s than one, the others stay in the list.
         Select Case AantalTokensDieNogOpgezetKunnenWorden
 
             Case 0 '  no pawns can be added, 
@@ -2023,7 +2025,7 @@ eindelijn:
                 '    it may be evaluated whether or not this choice contains a throw of 1
                 StartedPlayerChooseAction()
 
-            Case 1
+            Case Is >= 1
 
                 '
                 ' one additional pawn can be entered as long as this is done at the 
@@ -2379,7 +2381,8 @@ eindelijn:
             '
             ' disable weatherbcocks towards player ...
             '
-            If CurrentPlayer = 0 Then
+            ' The home's own colour: a struck piece flies home in its colour, not the striker's.
+            If InStr(Bestemming.Name, "white") <> 0 Then
                 MainFrm.pb_temp.Image = graphics.marble_marble.Image
             Else
                 MainFrm.pb_temp.Image = graphics.marble_green.Image

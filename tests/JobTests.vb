@@ -57,6 +57,11 @@ Public Class JobTests
     Public Sub Cast_PutsAStickScoreIntoThePlayersList()
         Run(Sub()
                 Game()
+                ' A cast while a score choice is pending is ignored; the next one counts.
+                Waiting4Selection = True
+                Click(MainFrm.btn_cast)
+                Assert.Equal(0, MainFrm.lb_stack1.Items.Count)
+                Waiting4Selection = False
                 Click(MainFrm.btn_cast)
                 Dim score = CInt(MainFrm.lbl_score.Text)
                 Assert.Contains(score, {1, 2, 3, 4, 6, 8})
@@ -75,6 +80,15 @@ Public Class JobTests
                 Assert.Equal("pb_w01_y15", Pawns(0).MyCurrentLocation)
                 Assert.Equal("InGame", MainFrm.white_home01.Tag)
                 Assert.Same(graphics.marble_marble.Image, MainFrm.pb_w01_y15.Image)
+
+                ' A 1 cast with a 1 saved enters one more piece and keeps the other 1.
+                Game()
+                Place(0, "pb_w03_y17")
+                PlayerSequence(0).Stage = "Started"
+                MainFrm.lb_stack1.Items.Add(1)
+                ProcessThrow(1)
+                Assert.Equal("pb_w01_y15", Pawns(1).MyCurrentLocation)
+                Assert.Equal({1}, MainFrm.lb_stack1.Items.Cast(Of Integer)())
             End Sub)
     End Sub
 
@@ -110,6 +124,9 @@ Public Class JobTests
     Public Sub Move_LandsWhereThePathSaysAndUsesUpBothEqualScores()
         Run(Sub()
                 TwoEqualScores()
+                ParkVink()
+                DoMoveClick()
+                Assert.Equal("No Token selected yet", Said.Last())
                 WhiteMoves("pb_w03_y17")
                 Assert.Equal("pb_w07_y21", Pawns(0).MyCurrentLocation)
                 Assert.Same(graphics.marble_marble.Image, MainFrm.pb_w07_y21.Image)
