@@ -233,28 +233,15 @@ Partial Public Class MainFrm
     End Sub
 
 
-    ''' <summary>
-    ''' These method names drop the underscore between w62 and y00, but the Handles clause names
-    ''' pb_w62_y00. Only that clause decides which control's events arrive here; the method name has
-    ''' no effect on binding.
-    ''' </summary>
-    Private Sub pb_w62y00_MouseDown(sender As Object, e As MouseEventArgs) Handles pb_w62_y00.MouseDown
+    Private Sub pb_w62_y00_MouseDown(sender As Object, e As MouseEventArgs) Handles pb_w62_y00.MouseDown
         DoBoardMouseDown(sender, e)
 
     End Sub
-    ''' <summary>
-    ''' The name mismatch is harmless for the same reason: the Handles clause, not the method name,
-    ''' links this handler to pb_w62_y00.
-    ''' </summary>
-    Private Sub pb_w62y00MouseEnter(sender As Object, e As EventArgs) Handles pb_w62_y00.MouseEnter
+    Private Sub pb_w62_y00MouseEnter(sender As Object, e As EventArgs) Handles pb_w62_y00.MouseEnter
         DoBoardMouseEnter(sender, e)
 
     End Sub
-    ''' <summary>
-    ''' Renaming this method to match the others would change nothing at run time, as long as the
-    ''' Handles clause stays as it is.
-    ''' </summary>
-    Private Sub pb_w62y00MouseLeave(sender As Object, e As EventArgs) Handles pb_w62_y00.MouseLeave
+    Private Sub pb_w62_y00MouseLeave(sender As Object, e As EventArgs) Handles pb_w62_y00.MouseLeave
         DoBoardMouseLeave(sender, e)
 
     End Sub

@@ -94,7 +94,7 @@ Partial Public Class MainFrm
         MainMod.DoBoardCellClick(sender, e)
     End Sub
 
-    Private Sub pb_w44_y60_Click(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles pb_w54_y60.Click
+    Private Sub pb_w54_y60_Click(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles pb_w54_y60.Click
         MainMod.DoBoardCellClick(sender, e)
     End Sub
 
@@ -162,7 +162,7 @@ Partial Public Class MainFrm
         MainMod.DoBoardCellClick(sender, e)
     End Sub
 
-    Private Sub pb_w62y00_Click(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles pb_w62_y00.Click
+    Private Sub pb_w62_y00_Click(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles pb_w62_y00.Click
         MainMod.DoBoardCellClick(sender, e)
     End Sub
 

@@ -677,17 +677,13 @@ Partial Public Class MainFrm
     Private Sub pb_w53_y59MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles pb_w53_y59.MouseLeave
         DoBoardMouseLeave(sender, e)
     End Sub
-    ''' <summary>
-    ''' The Handles clause, not the method name, decides the control: these three handlers serve
-    ''' pb_w54_y60.
-    ''' </summary>
-    Private Sub pb_w44_y60_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles pb_w54_y60.MouseDown
+    Private Sub pb_w54_y60_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles pb_w54_y60.MouseDown
         DoBoardMouseDown(sender, e)
     End Sub
-    Private Sub pb_w44_y60MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles pb_w54_y60.MouseEnter
+    Private Sub pb_w54_y60MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles pb_w54_y60.MouseEnter
         DoBoardMouseEnter(sender, e)
     End Sub
-    Private Sub pb_w44_y60MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles pb_w54_y60.MouseLeave
+    Private Sub pb_w54_y60MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles pb_w54_y60.MouseLeave
         DoBoardMouseLeave(sender, e)
     End Sub
     Private Sub pb_w55_y49_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles pb_w55_y49.MouseDown
