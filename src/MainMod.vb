@@ -13,7 +13,7 @@ Module MainMod
     ''' Validates a move to make it is a legitimate move according to the rules
     ''' Note that this function does not do the actual move, It returns a true if the 
     ''' Destination is valid for the requested move and also checks if the player has
-    ''' enough tokens to cover the NumberofTokens2Move.
+    ''' enough tokens to cover the NumberOfTokens2Move.
     ''' It also returns the total number of tokens to be moved in the variable NumberOfTokens2Move
     ''' assuming that this is highly likely to be moved. The move will actual include all
     ''' tokens at the current location.
@@ -84,7 +84,7 @@ Module MainMod
                 Select Case resp
                     Case MsgBoxResult.Cancel, MsgBoxResult.No
                     ' end the function by returning false
-                        Numberoftokens2move = 0
+                        NumberOfTokens2Move = 0
                         reply = False
                         ' Jumps past the destination lookup, so Destination keeps the caller's
                         ' value. Every caller in this module passes Nothing.
@@ -108,7 +108,7 @@ Module MainMod
         ' MovenPlaces / NumberOfTokens2Move is exact, because the whole stack moves only when the
         ' score divides evenly; otherwise the divisor is 1.
         If NumberOfTokens2Move > 1 Then
-            Log("The total score of " & MovenPlaces & " is used to move " & Numberoftokens2Move & " pieces. The stack moves effectively " & (MovenPlaces / NumberOfTokens2Move) & " places")
+            Log("The total score of " & MovenPlaces & " is used to move " & NumberOfTokens2Move & " pieces. The stack moves effectively " & (MovenPlaces / NumberOfTokens2Move) & " places")
         End If
 
 
@@ -734,7 +734,7 @@ EindeValidatie:
                 ' yet.
                 If MainFrm.vink.Parent.Name = "park" And moveable = 1 And ActieVink IsNot Nothing Then
                     If Debugrun Then WriteLog("[DoListBoxClick] keuze 2a zet een vink")
-                    ZetVink(ActieVInk) '  gedaan indien een en slecht een  te verplaatsen pion
+                    ZetVink(ActieVink) '  gedaan indien een en slecht een  te verplaatsen pion
                 End If
 
                 MainFrm.lbl_moves.Text = "Move " & MovenPlaces & " places"
@@ -954,7 +954,7 @@ EindeValidatie:
                 wissel += "Empty Cell" & vbCrLf
                 wissel = wissel & "Tag: " & Pb.Tag
             Else
-                wissel = wissel & "Tag: " & Pb.Tag & vbCrlf
+                wissel = wissel & "Tag: " & Pb.Tag & vbCrLf
                 For Each Item In CellPopulation
                     wissel &= Item.MyColor & " Piece, Currentlocation: " & Item.MyCurrentLocation & vbCrLf
                 Next
@@ -983,7 +983,7 @@ EindeValidatie:
             If CellOffLimit IsNot Nothing Then
                 ' The cell that last received a stack is skipped, which leaves clicks on it
                 ' disabled.
-                If CellOffLimit.Name = sender.name Then
+                If CellOffLimit.Name = sender.Name Then
                     GoTo eindelijn
                 End If
             End If
@@ -1341,7 +1341,7 @@ eindelijn:
         '
     End Sub ' PopPiecesFromHome
 
-    Public Sub doPassClick()
+    Public Sub DoPassClick()
         Dim Lb As ListBox = Nothing
         
         Select Case CurrentPlayer
@@ -1370,7 +1370,7 @@ eindelijn:
         Call SwapPlayers() ' switch sides and signal from there that
         ' an "enter pawn" message is required...
 
-    End Sub ' doPassClick
+    End Sub ' DoPassClick
 
     ''' <summary>Activates the Cast the Stick contextual help message once the Castbutton has been put on focus.</summary>
     Public Sub StartedPlayerChooseAction()
@@ -1724,8 +1724,8 @@ eindelijn:
                     End Select
                 Case "Started"
 
-                    If DebugRun Then WriteLog("[ProcessThrow] currentplayer =" & CurrentPlayer)
-                    If DebugRun Then WriteLog("[ProcessThrow] SamePlayerShootAgain =" & SamePlayerShootAgain)
+                    If Debugrun Then WriteLog("[ProcessThrow] currentplayer =" & CurrentPlayer)
+                    If Debugrun Then WriteLog("[ProcessThrow] SamePlayerShootAgain =" & SamePlayerShootAgain)
                     If PlayerIsOnBoard(PlayerSequence(CurrentPlayer).myColor) Then ' existing player with a Pawn on the board
 
                         ' After an entry that granted an extra throw, the throw goes straight to
@@ -2134,7 +2134,7 @@ eindelijn:
             '  A is er op dit moment nog een blokkade aanwezig.
             '
             Dim ActieVink As PictureBox = Nothing
-            Dim moveable As Integer = GetNumberOfMovablePieces(ActieVInk)
+            Dim moveable As Integer = GetNumberOfMovablePieces(ActieVink)
 
             ' The first attempt moves with the sum of all scores.
             MovenPlaces = GetListBoxTotalScore(Lb) '  set start of the best possible combinations
@@ -2147,10 +2147,10 @@ eindelijn:
                 Dim Destination As PictureBox = Nothing
                 Dim aa As Boolean = False
                 Dim NumberOfTokens2Move As Integer = 0
-                If PiecesThatCanLoveList IsNot Nothing Then ' to fix bug 4
+                If PiecesThatCanMoveList IsNot Nothing Then ' to fix bug 4
                     ' Each candidate pawn is ticked in turn and validated. The first that
                     ' validates is used, and the tick stays on it. Validation itself may strike.
-                    For Each element In PiecesThatCanLoveList ' geeft dus altijd de meest rechtse ...
+                    For Each element In PiecesThatCanMoveList ' geeft dus altijd de meest rechtse ...
                         ' achterliggende waarde van een te verbeteren zet
                         '
                         ' need the pawn's name to force the choice as only pawns and not just cells will respond to that
@@ -2253,13 +2253,13 @@ eindelijn:
             Loop ' ----> if first is false than next and but first select the bruikbare scores into the listbox at index zero
 
             ' Reached only when no combination validated.
-            doPassClick(
+            DoPassClick(
                 ) ' de computeropponent zal daadwerkelijk stug passen.
 
         Else  ' Player has no moveable pieces on the board
             If Debugrun Then WriteLog("[ComputerOpponentMovePiece] ik pass C ")
 
-            doPassClick()
+            DoPassClick()
 
         End If
 
@@ -2359,7 +2359,7 @@ eindelijn:
             DoMoveClick()
         Else
             If Debugrun Then WriteLog("[ComputerOpponentEnterFirstPieces] ik pass ")
-            doPassClick()
+            DoPassClick()
         End If
 
 

@@ -1,6 +1,6 @@
 Module init
     Public Combinaties() As ScoreCombinationsRecord
-    Public PiecesThatCanLoveList() As Int32
+    Public PiecesThatCanMoveList() As Int32
     ''' <summary>
     ''' Comma-joined so that a location can be checked with InStr. White's Citadel cells are 61 and
     ''' 62 on the w axis, and green's are on the y axis.
@@ -542,7 +542,7 @@ Module init
         Dim myCount As Int32 = 0
         ' The list is rebuilt on every call. It stays Nothing when pb arrives already set or when
         ' no piece qualifies.
-        If PiecesThatCanLoveList IsNot Nothing Then PiecesThatCanLoveList = Nothing     'Reset de lijst van stukken die kunnen worden bewogen
+        If PiecesThatCanMoveList IsNot Nothing Then PiecesThatCanMoveList = Nothing     'Reset de lijst van stukken die kunnen worden bewogen
         For j = 0 To Pawns.Length - 1
             With Pawns(j)
                 If .MyColor = PlayerSequence(CurrentPlayer).myColor And
@@ -556,13 +556,13 @@ Module init
                         ' found.
                         If pb Is Nothing Then                   'Als niet ingevuld is het eerste beschikbare element nemen
                             pb = TryCast(MainFrm.Controls.Item(.MyCurrentLocation), PictureBox)
-                            If PiecesThatCanLoveList Is Nothing Then
-                                ReDim PiecesThatCanLoveList(myCount)        'Voeg het eerste stuk toe aan de lijst van stukken die kunnen worden bewogen
-                                PiecesThatCanLoveList(myCount) = j
+                            If PiecesThatCanMoveList Is Nothing Then
+                                ReDim PiecesThatCanMoveList(myCount)        'Voeg het eerste stuk toe aan de lijst van stukken die kunnen worden bewogen
+                                PiecesThatCanMoveList(myCount) = j
                             Else
                                 myCount = myCount + 1
-                                ReDim Preserve PiecesThatCanLoveList(myCount)
-                                PiecesThatCanLoveList(myCount) = j
+                                ReDim Preserve PiecesThatCanMoveList(myCount)
+                                PiecesThatCanMoveList(myCount) = j
                             End If
                         End If
                     End If
