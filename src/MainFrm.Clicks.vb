@@ -607,16 +607,14 @@ Partial Public Class MainFrm
     End Sub
 
     ''' <summary>
-    ''' Compares CheckBox1.Checked against a local that is always True, so this is the same as
-    ''' testing Checked directly. ShowPaths is kept as 1 for checked and 0 for unchecked.
+    ''' ShowPaths is kept as 1 for checked and 0 for unchecked.
     ''' </summary>
     Private Sub CheckBox1_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles CheckBox1.CheckedChanged
-        Dim checked As Boolean = True
         ' Changes are applied and saved only once StartingUp is False. Setting Checked from the
         ' stored value while the form starts up fires this event, and the guard keeps that from
         ' rewriting the setting.
         If (init.StartingUp = False) Then
-            If checked = CheckBox1.Checked Then
+            If CheckBox1.Checked Then
                 ' The checked state shows the lined background, and unchecked shows the plain one.
                 Me.BackgroundImage = graphics.pb_belijnd.Image
                 My.Settings.ShowPaths = 1

@@ -1427,8 +1427,7 @@ eindelijn:
                 '  In case a human opponent Is invited to enter a pawn in stead of having a standard pawn moving then a 
                 '  Changed selection is in place and the PASS Button is enabled. NOTE that this condition is thus bijna gegeven.
                 '
-                If PlayerSequence (CurrentPlayer).myTypeOfPlayer = "Computer Opponent" AndAlso
-                    PlayerSequence (CurrentPlayer).myTypeOfPlayer = "Computer Opponent"
+                If PlayerSequence(CurrentPlayer).myTypeOfPlayer = "Computer Opponent" Then
                     ComputerOpponentChooseAction()
                 End If
             ElseIf NumberOf1s = 0 And AantalTokensDieNogOpgezetKunnenWorden <> 0 Then
@@ -1445,8 +1444,7 @@ eindelijn:
                 AantalTokensDieNogOpgezetKunnenWorden = 0
                 NewPieceAllowed = False 'Verhindert te PopPiecesFromHome te gaan
                 Waiting4Selection = True ' allow item selection in SLB1 asap for moving pieces on the board.
-                If PlayerSequence (CurrentPlayer).myTypeOfPlayer = "Computer Opponent" AndAlso
-                    PlayerSequence (CurrentPlayer).myTypeOfPlayer = "Computer Opponent"
+                If PlayerSequence(CurrentPlayer).myTypeOfPlayer = "Computer Opponent" Then
                     ComputerOpponentMovePiece()
                 End If
                 '
@@ -1470,8 +1468,7 @@ eindelijn:
                 AantalTokensDieNogOpgezetKunnenWorden = 0
                 NewPieceAllowed = False
                 Waiting4Selection = True
-                If PlayerSequence (CurrentPlayer).myTypeOfPlayer = "Computer Opponent" AndAlso
-                    PlayerSequence (CurrentPlayer).myTypeOfPlayer = "Computer Opponent"
+                If PlayerSequence(CurrentPlayer).myTypeOfPlayer = "Computer Opponent" Then
                     ComputerOpponentMovePiece()
                 End If
             Else
@@ -1486,8 +1483,7 @@ eindelijn:
                 AantalTokensDieNogOpgezetKunnenWorden = 0
                 NewPieceAllowed = False
                 Waiting4Selection = True
-                If PlayerSequence (CurrentPlayer).myTypeOfPlayer = "Computer Opponent" AndAlso
-                    PlayerSequence (CurrentPlayer).myTypeOfPlayer = "Computer Opponent"
+                If PlayerSequence(CurrentPlayer).myTypeOfPlayer = "Computer Opponent" Then
                     ComputerOpponentMovePiece()
                 End If
             End If
@@ -1516,8 +1512,7 @@ eindelijn:
             AantalTokensDieNogOpgezetKunnenWorden = 0
             NewPieceAllowed = False
             Waiting4Selection = True
-            If PlayerSequence (CurrentPlayer).myTypeOfPlayer = "Computer Opponent" AndAlso
-                PlayerSequence (CurrentPlayer).myTypeOfPlayer = "Computer Opponent"
+            If PlayerSequence(CurrentPlayer).myTypeOfPlayer = "Computer Opponent" Then
                 ComputerOpponentMovePiece()
             End If
             ' 
@@ -1984,8 +1979,7 @@ eindelijn:
         '  Automatically jump to the enter Piece status because we start with a 1 onboard
         '
 
-        If (PlayerSequence (CurrentPlayer).myTypeOfPlayer = "Computer Opponent") _
-            AndAlso (PlayerSequence (CurrentPlayer).myTypeOfPlayer = "Computer Opponent") Then
+        If PlayerSequence(CurrentPlayer).myTypeOfPlayer = "Computer Opponent" Then
             ComputerOpponentEnterFirstPieces()
         End If
 
@@ -2253,8 +2247,7 @@ eindelijn:
             Loop ' ----> if first is false than next and but first select the bruikbare scores into the listbox at index zero
 
             ' Reached only when no combination validated.
-            DoPassClick(
-                ) ' de computeropponent zal daadwerkelijk stug passen.
+            DoPassClick() ' de computeropponent zal daadwerkelijk stug passen.
 
         Else  ' Player has no moveable pieces on the board
             If Debugrun Then WriteLog("[ComputerOpponentMovePiece] ik pass C ")
@@ -2439,13 +2432,6 @@ eindelijn:
         Dim x2 As Long = Bestemming.Location.X
         Dim y2 As Long = Bestemming.Location.Y
 
-
-        x1 = MainFrm.pb_temp.Location.X
-        y1 = MainFrm.pb_temp.Location.Y
-
-        x2 = Bestemming.Location.X
-        y2 = Bestemming.Location.Y
-
         Dim deltaX As Single
         Dim deltaY As Single
         Dim newY As Single
@@ -2602,10 +2588,9 @@ eindelijn:
     '
     Public Function GetErrorLineNumber(ByRef ex As Exception) As String
         Dim reply As String
-        Dim trace As New StackTrace(True)
         ' Frame 0 of the exception's trace is where it was thrown; the line number is 0 when no
         ' debug symbols are available.
-        trace = New StackTrace(ex, True)
+        Dim trace As New StackTrace(ex, True)
         ' Get the top stack Frame
         reply = "Error at Line: " & trace.GetFrame(0).GetFileLineNumber().ToString()
         Return reply

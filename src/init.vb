@@ -118,7 +118,7 @@ Module init
             Case ComputerOpponent                 'Een computer-opponent dobbelt onmiddellijk
                 MainFrm.txt_info.Text = ("Computer Opponent " & PlayerSequence(CurrentPlayer).myAlias & " casts the die.")
                 Log("Computer Opponent " & PlayerSequence(CurrentPlayer).myAlias & " casts the die.")
-                MainFrm.btn_cast_Click(VariantType.Null, Nothing)       'Versimpeling van de click-actie
+                MainFrm.btn_cast_Click(vbNull, Nothing)       'Versimpeling van de click-actie
         End Select
     End Sub
     ''' <summary>
@@ -818,15 +818,15 @@ Module init
         '--- Allemaal sorteren (comb sort, aflopend op score)
         aantal = Combinaties.Length - 1
         Do
-            aantal = CLng(Int(aantal / 1.3))
+            aantal = Int(aantal / 1.3)
             If aantal < 1 Then aantal = 1
             cnt = 0
             For j = 0 To Combinaties.Length - 1 - aantal
                 Dim j0 As Int64 = j + aantal
-                If Combinaties(j).Score < Combinaties(CInt(j0)).Score Then
+                If Combinaties(j).Score < Combinaties(j0).Score Then
                     htemp = Combinaties(j)
-                    Combinaties(j) = Combinaties(CInt(j0))
-                    Combinaties(CInt(j0)) = htemp
+                    Combinaties(j) = Combinaties(j0)
+                    Combinaties(j0) = htemp
                     cnt = cnt + 1
                 End If
             Next
