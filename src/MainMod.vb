@@ -655,7 +655,7 @@ EindeValidatie:
     ''' </summary>
     Public Sub ParkVink()
         '
-        ' Step 1 : Vink off en naar Park
+        ' Vink off en naar Park
         '
         MainFrm.vink.Visible = False
         MainFrm.vink.Parent = MainFrm.park
@@ -758,7 +758,7 @@ EindeValidatie:
                     Select1HomePiece() ' zodat PopPiecesFromHome1() werkt !     
 
                     PopPiecesFromHome()     ' om alle ongebruikte 1's te verwerken
-                    Info("A new piece has been automatically added.") ' fixed (bug 1 van 4)
+                    Info("A new piece has been automatically added.")
                     MovenPlaces = CInt(Lb.SelectedItem)
                     MainFrm.lbl_moves.Text = "Move " & MovenPlaces & " places"
                     MainFrm.move_pawn.Image = graphics.pb_move_enabled.Image
@@ -780,7 +780,6 @@ EindeValidatie:
                         Case 0
                             If Debugrun Then WriteLog("[DoListBoxClick] keuze 4a")
                             If NewPieceAllowed Then
-                                ' Fix bug 01
                                 '(ongebruikte 1's worden nog steeds gewoon gecumuleerd en toegevoegd aan de slb)
                                 '
                                 MainFrm.lbl_moves.Text = "Move 0 places"
@@ -1180,7 +1179,6 @@ eindelijn:
             ' removed, however many slots were entered.
             For i = 0 To Lb.Items.Count - 1
                 If Lb.Items(i) = 1 Then
-                    ' bug fix 03
                     Lb.Items.Remove(Lb.Items(i))
                     Exit For
                 End If
@@ -1213,11 +1211,10 @@ eindelijn:
             ' An empty list ends the turn unless an extra throw is pending; with one pending, the
             ' Started branch below grants it.
             If SamePlayerShootAgain <> CurrentPlayer Then
-                ' Step x 
                 ' Switch sides and move on with the game
                 PlayerSequence(CurrentPlayer).Stage = "Started"
                 wieswapt = "popfrom home"
-                Call SwapPlayers()  '>>>  step 9
+                Call SwapPlayers()
                 Exit Sub
             End If  ' as move did not result in new number of 1's this player  must stop
 
@@ -1243,7 +1240,7 @@ eindelijn:
             MainFrm.btn_cast.Image = graphics.pb_cast_enabled.Image
 
             ' Do not switch sides, because player needs to cast again 
-            Exit Sub   '  but        -------> step 7
+            Exit Sub
         End If
         '
         ' option for this player is within the slb and items with value one can be entered  
@@ -1307,7 +1304,7 @@ eindelijn:
                     Waiting4Selection = False
                     '
                     Info(aa)
-                    Exit Sub  '-----> step 7
+                    Exit Sub
                 Else
                     '
                     '  None of the 2 above options are available, so:
@@ -1333,7 +1330,7 @@ eindelijn:
                         '
                         MainFrm.pass.Enabled = True
                         MainFrm.pass.Image = graphics.pb_pass_enabled.Image
-                        Exit Sub ' ---> step 7a
+                        Exit Sub
                     End If  ' nothing left
 
                 End If
@@ -1641,7 +1638,7 @@ eindelijn:
                 If AantalInCitadel(ActiveCitadel) <> 0 Then
 
                     ' After a win the method returns without swapping players.
-                    If ActiveCitadel IsNot Nothing Then ' Fix for bug 2 
+                    If ActiveCitadel IsNot Nothing Then
                         ' Pb should be made into a BearOff function of itself.
                         BearOffPiece(ActiveCitadel)
                         '
@@ -1666,7 +1663,7 @@ eindelijn:
                 Log(PlayerSequence(CurrentPlayer).myAlias & " threw " & StickValue & " but needs only scores of 1 in order to bear off pieces.")
             End If
 
-            Call SwapPlayers() '->  Step 9 Swap sides
+            Call SwapPlayers()
             Exit Sub
         Else
             ' try to nonprocess throws further than the Home exit of the game.
@@ -1686,7 +1683,7 @@ eindelijn:
                     ' the swap.
                     Sleep(1600)
                     wieswapt = "Overshoot of Citadel"
-                    Call SwapPlayers() '->  Step 9 Swap sides
+                    Call SwapPlayers()
                     Exit Sub
                 End If
 
@@ -1715,7 +1712,7 @@ eindelijn:
                         Case Else
                             Log(PlayerSequence(CurrentPlayer).myAlias & " threw " & StickValue & ". Score added to players' stack.")
                             wieswapt = "ProcessThrow 1"
-                            Call SwapPlayers() '->  Step 9 Swap sides
+                            Call SwapPlayers()
                     End Select
                 Case "Started"
 
@@ -2141,7 +2138,7 @@ eindelijn:
                 Dim Destination As PictureBox = Nothing
                 Dim aa As Boolean = False
                 Dim NumberOfTokens2Move As Integer = 0
-                If PiecesThatCanMoveList IsNot Nothing Then ' to fix bug 4
+                If PiecesThatCanMoveList IsNot Nothing Then
                     ' Each candidate pawn is ticked in turn and validated. The first that
                     ' validates is used, and the tick stays on it. Validation itself may strike.
                     For Each element In PiecesThatCanMoveList ' geeft dus altijd de meest rechtse ...
@@ -2302,7 +2299,6 @@ eindelijn:
     '  zodat een weergave met score niet noodzakelijk is.
 
 
-    '  THIS FIXES BUG 4
     '  
     ' bloot de vroegere bug (bug 2) is behoorlijk moeilijke omdat ie complex ws.
     ' Determine whether the player has any
@@ -2493,7 +2489,7 @@ eindelijn:
 
         MainFrm.pb_temp.BringToFront()
         ' Einde poging
-        'Step 5 Regain Cell control
+        ' Regain Cell control
         Bestemming.BringToFront()
         MainFrm.pb_temp.Visible = False
         MainFrm.pb_temp.Location = New Point(0, 0)
