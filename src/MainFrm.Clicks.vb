@@ -591,7 +591,7 @@ Partial Public Class MainFrm
     ''' <summary>
     ''' Opens Finkel modally; input to the board is blocked until it is closed.
     ''' </summary>
-    Private Sub ToolStripMenuItem3_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem3.Click
+    Private Sub ProfessorIrvingFinkelToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ProfessorIrvingFinkelToolStripMenuItem.Click
         Finkel.ShowDialog()
     End Sub
 
@@ -599,7 +599,7 @@ Partial Public Class MainFrm
     ''' The help file path comes from the directory of the first command-line argument, the
     ''' executable path. It is not taken from My.Application.Info.DirectoryPath as the PDF path is.
     ''' </summary>
-    Private Sub ToolStripMenuItem2_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem2.Click
+    Private Sub RulesOfTheGameToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles RulesOfTheGameToolStripMenuItem.Click
         Dim loadcom As String = System.IO.Path.GetDirectoryName(System.Environment.GetCommandLineArgs()(0))
         Dim strFilepath As String = System.IO.Path.Combine(loadcom, "Rules.chm")
         ' ShowHelp is given this form as parent so the help window is tied to the main window.
@@ -609,12 +609,12 @@ Partial Public Class MainFrm
     ''' <summary>
     ''' ShowPaths is kept as 1 for checked and 0 for unchecked.
     ''' </summary>
-    Private Sub CheckBox1_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles CheckBox1.CheckedChanged
+    Private Sub chk_show_paths_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles chk_show_paths.CheckedChanged
         ' Changes are applied and saved only once StartingUp is False. Setting Checked from the
         ' stored value while the form starts up fires this event, and the guard keeps that from
         ' rewriting the setting.
         If (init.StartingUp = False) Then
-            If CheckBox1.Checked Then
+            If chk_show_paths.Checked Then
                 ' The checked state shows the lined background, and unchecked shows the plain one.
                 Me.BackgroundImage = graphics.pb_belijnd.Image
                 My.Settings.ShowPaths = 1

@@ -10,7 +10,7 @@ Partial Class MainFrm
     Friend WithEvents ExitGameToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents HelpToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents AboutAgonTheQueensGuardsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem3 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ProfessorIrvingFinkelToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ProfessorFinkelsAgonGameToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents GameRulesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolTip As System.Windows.Forms.ToolTip
@@ -18,7 +18,7 @@ Partial Class MainFrm
     Friend WithEvents stick3 As System.Windows.Forms.PictureBox
     Friend WithEvents stick1 As System.Windows.Forms.PictureBox
     Friend WithEvents stick2 As System.Windows.Forms.PictureBox
-    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents btn_combine As System.Windows.Forms.Button
     Friend WithEvents richting As System.Windows.Forms.PictureBox
     Friend WithEvents park As System.Windows.Forms.PictureBox
     Friend WithEvents green_home01 As System.Windows.Forms.PictureBox

@@ -4,7 +4,7 @@ Partial Public Class MainFrm
 
 #Region "Main EventHandlers"
 
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+    Private Sub btn_combine_Click(sender As Object, e As EventArgs) Handles btn_combine.Click
 
         Dim ThisBox As ListBox
         ThisBox = Me.lb_stack1
@@ -73,17 +73,17 @@ Partial Public Class MainFrm
         lbl_moves.Parent = move_pawn
         lbl_moves.Location = New Point(10, 2)
         lbl_moves.Text = ""
-        ' StartingUp stays True for the whole setup. Setting CheckBox1.Checked below raises
+        ' StartingUp stays True for the whole setup. Setting chk_show_paths.Checked below raises
         ' CheckedChanged when the value changes, and the flag is already set by then.
         StartingUp = True
         ' Only the exact value "0" selects the plain background. Any other setting value gives the
         ' lined one.
         If My.Settings.ShowPaths = "0" Then
             Me.BackgroundImage = graphics.pb_background.Image
-            CheckBox1.Checked = False
+            chk_show_paths.Checked = False
         Else
             Me.BackgroundImage = graphics.pb_belijnd.Image
-            CheckBox1.Checked = True
+            chk_show_paths.Checked = True
         End If
 
         LogDir = System.IO.Path.Combine(My.Application.Info.DirectoryPath, "log")

@@ -112,8 +112,8 @@ Partial Public Class MainFrm
         Me.pass = New System.Windows.Forms.PictureBox()
         Me.enter_pawns = New System.Windows.Forms.PictureBox()
         Me.txt_info = New System.Windows.Forms.TextBox()
-        Me.CheckBox1 = New System.Windows.Forms.CheckBox()
-        Me.Button1 = New System.Windows.Forms.Button()
+        Me.chk_show_paths = New System.Windows.Forms.CheckBox()
+        Me.btn_combine = New System.Windows.Forms.Button()
         Me.MenuStrip = New System.Windows.Forms.MenuStrip()
         Me.FileToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.NewGameToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -121,8 +121,8 @@ Partial Public Class MainFrm
         Me.ExitGameToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.HelpToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.GameRulesToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem2 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem3 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.RulesOfTheGameToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ProfessorIrvingFinkelToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ProfessorFinkelsAgonGameToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.AboutAgonTheQueensGuardsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.lbl_status = New System.Windows.Forms.StatusStrip()
@@ -1291,24 +1291,24 @@ Partial Public Class MainFrm
         Me.txt_info.Size = New System.Drawing.Size(568, 40)
         Me.txt_info.TabIndex = 99
         '
-        'CheckBox1
+        'chk_show_paths
         '
-        Me.CheckBox1.AutoSize = True
-        Me.CheckBox1.Location = New System.Drawing.Point(685, 630)
-        Me.CheckBox1.Name = "CheckBox1"
-        Me.CheckBox1.TabIndex = 100
-        Me.CheckBox1.Text = "Show paths"
-        Me.CheckBox1.UseVisualStyleBackColor = False
-        Me.CheckBox1.BackColor = System.Drawing.Color.Transparent
+        Me.chk_show_paths.AutoSize = True
+        Me.chk_show_paths.Location = New System.Drawing.Point(685, 630)
+        Me.chk_show_paths.Name = "chk_show_paths"
+        Me.chk_show_paths.TabIndex = 100
+        Me.chk_show_paths.Text = "Show paths"
+        Me.chk_show_paths.UseVisualStyleBackColor = False
+        Me.chk_show_paths.BackColor = System.Drawing.Color.Transparent
         '
-        'Button1
+        'btn_combine
         '
-        Me.Button1.Location = New System.Drawing.Point(820, 626)
-        Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(100, 23)
-        Me.Button1.TabIndex = 101
-        Me.Button1.Text = "Combine"
-        Me.Button1.UseVisualStyleBackColor = True
+        Me.btn_combine.Location = New System.Drawing.Point(820, 626)
+        Me.btn_combine.Name = "btn_combine"
+        Me.btn_combine.Size = New System.Drawing.Size(100, 23)
+        Me.btn_combine.TabIndex = 101
+        Me.btn_combine.Text = "Combine"
+        Me.btn_combine.UseVisualStyleBackColor = True
         '
         'MenuStrip
         '
@@ -1341,7 +1341,7 @@ Partial Public Class MainFrm
         '
         'HelpToolStripMenuItem
         '
-        Me.HelpToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.GameRulesToolStripMenuItem, Me.ToolStripMenuItem2, Me.ToolStripMenuItem3, Me.ProfessorFinkelsAgonGameToolStripMenuItem, Me.AboutAgonTheQueensGuardsToolStripMenuItem})
+        Me.HelpToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.GameRulesToolStripMenuItem, Me.RulesOfTheGameToolStripMenuItem, Me.ProfessorIrvingFinkelToolStripMenuItem, Me.ProfessorFinkelsAgonGameToolStripMenuItem, Me.AboutAgonTheQueensGuardsToolStripMenuItem})
         Me.HelpToolStripMenuItem.Name = "HelpToolStripMenuItem"
         Me.HelpToolStripMenuItem.Text = "&Help"
         '
@@ -1350,15 +1350,15 @@ Partial Public Class MainFrm
         Me.GameRulesToolStripMenuItem.Name = "GameRulesToolStripMenuItem"
         Me.GameRulesToolStripMenuItem.Text = "Game Rules: Stick Values"
         '
-        'ToolStripMenuItem2
+        'RulesOfTheGameToolStripMenuItem
         '
-        Me.ToolStripMenuItem2.Name = "ToolStripMenuItem2"
-        Me.ToolStripMenuItem2.Text = "Rules of the Game"
+        Me.RulesOfTheGameToolStripMenuItem.Name = "RulesOfTheGameToolStripMenuItem"
+        Me.RulesOfTheGameToolStripMenuItem.Text = "Rules of the Game"
         '
-        'ToolStripMenuItem3
+        'ProfessorIrvingFinkelToolStripMenuItem
         '
-        Me.ToolStripMenuItem3.Name = "ToolStripMenuItem3"
-        Me.ToolStripMenuItem3.Text = "Professor Irving Finkel"
+        Me.ProfessorIrvingFinkelToolStripMenuItem.Name = "ProfessorIrvingFinkelToolStripMenuItem"
+        Me.ProfessorIrvingFinkelToolStripMenuItem.Text = "Professor Irving Finkel"
         '
         'ProfessorFinkelsAgonGameToolStripMenuItem
         '
@@ -1489,8 +1489,8 @@ Partial Public Class MainFrm
         Me.Controls.Add(Me.pass)
         Me.Controls.Add(Me.enter_pawns)
         Me.Controls.Add(Me.txt_info)
-        Me.Controls.Add(Me.CheckBox1)
-        Me.Controls.Add(Me.Button1)
+        Me.Controls.Add(Me.chk_show_paths)
+        Me.Controls.Add(Me.btn_combine)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
         Me.MainMenuStrip = Me.MenuStrip
         Me.MaximizeBox = False

@@ -62,8 +62,8 @@ Partial Public Class MainFrm
     Friend WithEvents enter_pawns As System.Windows.Forms.PictureBox
     Friend WithEvents home_focus_kader As System.Windows.Forms.PictureBox
     Friend WithEvents highlight As System.Windows.Forms.PictureBox
-    Friend WithEvents ToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RulesOfTheGameToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents white_bear As System.Windows.Forms.PictureBox
     Friend WithEvents green_bear As System.Windows.Forms.PictureBox
-    Friend WithEvents CheckBox1 As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_show_paths As System.Windows.Forms.CheckBox
 End Class

@@ -7,11 +7,11 @@ Public Class JobTests
                 My.Settings.ShowPaths = "0"
                 Load()
                 Assert.Same(graphics.pb_background.Image, MainFrm.BackgroundImage)
-                Assert.False(MainFrm.CheckBox1.Checked)
+                Assert.False(MainFrm.chk_show_paths.Checked)
                 My.Settings.ShowPaths = "1"
                 Load()
                 Assert.Same(graphics.pb_belijnd.Image, MainFrm.BackgroundImage)
-                Assert.True(MainFrm.CheckBox1.Checked)
+                Assert.True(MainFrm.chk_show_paths.Checked)
 
                 Dim cells = MainFrm.Controls.OfType(Of PictureBox)().Where(Function(p) p.Name.StartsWith("pb_w")).ToList()
                 Assert.Equal(64, cells.Count)
@@ -209,22 +209,22 @@ Public Class JobTests
         Run(Sub()
                 My.Settings.ShowPaths = "1"
                 Load()
-                Click(MainFrm.CheckBox1)
+                Click(MainFrm.chk_show_paths)
                 Assert.Same(graphics.pb_background.Image, MainFrm.BackgroundImage)
                 Assert.Equal("0", My.Settings.ShowPaths)
-                Click(MainFrm.CheckBox1)
+                Click(MainFrm.chk_show_paths)
                 Assert.Same(graphics.pb_belijnd.Image, MainFrm.BackgroundImage)
                 Assert.Equal("1", My.Settings.ShowPaths)
             End Sub)
     End Sub
 
     <Fact>
-    Public Sub Button1_CombinesTheScores2And4()
+    Public Sub CombineButton_CombinesTheScores2And4()
         Run(Sub()
                 Load()
-                MainFrm.Button1.PerformClick()
+                MainFrm.btn_combine.PerformClick()
                 Assert.Equal({6, 4, 2}, Combinaties.Select(Function(c) c.Score))
-                MainFrm.Button1.PerformClick()
+                MainFrm.btn_combine.PerformClick()
                 Assert.Equal({12, 8, 6, 4, 2}, Combinaties.Select(Function(c) c.Score))
                 Assert.Equal("0", Said.Single())
                 Assert.Equal({0}, MainFrm.lb_stack1.SelectedIndices.Cast(Of Integer)())
@@ -260,7 +260,7 @@ Public Class JobTests
                                Raise(window.LinkLabel, "OnLinkClicked", New LinkLabelLinkClickedEventArgs(window.LinkLabel.Links(0)))
                                window.btn_close.PerformClick()
                            End Sub
-                Dim opened = OpenedBy(Sub() MainFrm.ToolStripMenuItem3.PerformClick())
+                Dim opened = OpenedBy(Sub() MainFrm.ProfessorIrvingFinkelToolStripMenuItem.PerformClick())
                 Assert.Equal(New Size(250, 188), picture.Size)
                 Assert.StartsWith("Irving Finkel", text)
                 Assert.Equal("https://en.wikipedia.org/wiki/Irving_Finkel", opened)
