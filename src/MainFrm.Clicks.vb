@@ -568,18 +568,14 @@ Partial Public Class MainFrm
 
     ''' <summary>
     ''' File.Exists also returns False when the path cannot be checked, so an unreadable file gets
-    ''' the same "not found" message. Process.Start opens the PDF with the application associated
-    ''' with .pdf, under Mono on Unix through xdg-open. A failure, for example no associated
-    ''' application, is caught and reported instead of ending the program.
+    ''' the same "not found" message. OpenWithShell opens the PDF with the application associated
+    ''' with .pdf. A failure, for example no associated application, is caught and reported instead
+    ''' of ending the program.
     ''' </summary>
     Private Sub ProfessorFinkelsAgonGameToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ProfessorFinkelsAgonGameToolStripMenuItem.Click
         Try
             If File.Exists(Path.Combine(My.Application.Info.DirectoryPath, "ashtapada.pdf")) Then
-                If Environment.OSVersion.Platform = PlatformID.Unix Then
-                    Process.Start("xdg-open", """" & Path.Combine(My.Application.Info.DirectoryPath, "ashtapada.pdf") & """")
-                Else
-                    Process.Start(Path.Combine(My.Application.Info.DirectoryPath, "ashtapada.pdf"))
-                End If
+                OpenWithShell(Path.Combine(My.Application.Info.DirectoryPath, "ashtapada.pdf"))
             Else
                 MsgBox("PDF file not found", MsgBoxStyle.Information, "The Jungle game says:")
             End If

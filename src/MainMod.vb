@@ -2503,6 +2503,18 @@ eindelijn:
     End Sub   ' MoveFromA2B++
 
     ''' <summary>
+    ''' Opens a file or an address with the program the desktop associates with it. Mono on Unix
+    ''' reaches that program only through xdg-open; the quotes keep a path with spaces whole.
+    ''' </summary>
+    Public Sub OpenWithShell(ByVal Target As String)
+        If Environment.OSVersion.Platform = PlatformID.Unix Then
+            Process.Start("xdg-open", """" & Target & """")
+        Else
+            Process.Start(Target)
+        End If
+    End Sub
+
+    ''' <summary>
     ''' Writes a normal text to the info bar.
     ''' </summary>
     ''' <param name="tekst">Specifies the text to be displayed.</param>
